@@ -23,8 +23,8 @@ Public Class default_settings
         ' not a list.
         registry_x86.registry.AddParameter("CConfig", "g_font_options", "[""subpixel_antialias"",""directwrite"",""gray_antialias"",""no_round""]")
         ' VB does not treat backslash as an escape, so "\\" stores two backslash characters. Only
-        ' the doubled quote collapses, to one double-quote character; it falls between ")" and
-        ' "'".
+        ' the doubled quote collapses, to one double-quote character; it follows ")\" and
+        ' comes before "'".
         registry_x86.registry.AddParameter("CConfig", "g_word_separators", "./\\()\""'-:,.;<>~!@#$%^&*|+=[]{}`~?")
         registry_x86.registry.AddParameter("CConfig", "g_line_numbers", True)
         registry_x86.registry.AddParameter("CConfig", "g_gutter", True)
